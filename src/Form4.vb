@@ -24,9 +24,9 @@ Public Class Form4
         s1 = "a:= " & RandomNumber & ";"
         s2 = "b:= a div 1000;"
         s3 = "c:= a Mod 10;"
-        s = "d:= b + c;"
-        s4 = "g:= Sqr(b) + Sqr(c);"
-        ProgramTextBox.Text = s1 & vbCrLf & s2 & vbCrLf & s3 & vbCrLf & s & vbCrLf & s4 & vbCrLf & "Writeln('G = ', G);"
+        s4 = "d:= b + c;"
+        s5 = "g:= Sqr(b) + Sqr(c);"
+        ProgramTextBox.Text = s1 & vbCrLf & s2 & vbCrLf & s3 & vbCrLf & s4 & vbCrLf & s5 & vbCrLf & "Writeln('G = ', G);"
     End Sub
 
     'отправка и проверка ответа

@@ -29,9 +29,9 @@ Public Class Form5
         s1 = "a:= " & RandomNumber & ";"
         s2 = "b:= a div 1000;"
         s3 = "c:= a Mod 100;"
-        s = "d:= b - c;"
-        s4 = "If d < 20 Then g:= 3 * b Else g:= 3 * c;"
-        ProgramTextBox.Text = s1 & vbCrLf & s2 & vbCrLf & s3 & vbCrLf & s & vbCrLf & s4 & vbCrLf & "Writeln('G = ', G);"
+        s4 = "d:= b - c;"
+        s5 = "If d < 20 Then g:= 3 * b Else g:= 3 * c;"
+        ProgramTextBox.Text = s1 & vbCrLf & s2 & vbCrLf & s3 & vbCrLf & s4 & vbCrLf & s5 & vbCrLf & "Writeln('G = ', G);"
     End Sub
 
     'отправка и проверка ответа
