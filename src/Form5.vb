@@ -5,8 +5,8 @@ Public Class Form5
     Public LastTwoDigits As Integer 'третья формируемая переменная
     Public Difference As Integer
     Public Answer As Integer
-    Public Expected, Unused As Integer
-    Dim s, s1, s2, s3, s4, s5 As String
+    Public Expected As Integer
+    Dim s1, s2, s3, s4, s5 As String
     Dim r As New Random 'создание новой переменной для задания случайного значения
 
     'задаём действия при загрузке формы

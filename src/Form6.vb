@@ -1,6 +1,6 @@
 Public Class Form6
     Dim r As New Random 'создание новой переменной для задания случайного значения
-    Public LoopStart, LoopEnd, Divisor, Expected, Answer, Sum As Integer
+    Public LoopStart, LoopEnd, Divisor, Answer, Sum As Integer
 
     'задаём действия при загрузке формы
     Private Sub Form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
